@@ -75,6 +75,35 @@ Public Class ReplacedByNumbersRecordSeq
     End Sub
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://articles.datatype.tocinterface.cat.tecdoc.net")>  _
+Public Class ReplacedByNumbersRecord
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private replaceNumberField As String
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property replaceNumber() As String
+        Get
+            Return Me.replaceNumberField
+        End Get
+        Set
+            Me.replaceNumberField = value
+            Me.RaisePropertyChanged("replaceNumber")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
 ''' <summary>
 ''' One original-equipment number with its brand. Every member may be Nothing, so readers must check
 ''' each value before use.

@@ -764,6 +764,124 @@ End Class
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://carselection.datatype.tocinterface.cat.tecdoc.net")>  _
+Public Class VehicleByIdRecord
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private carIdField As System.Nullable(Of Long)
+    
+    Private manuNameField As String
+    
+    Private modelNameField As String
+    
+    Private typeNameField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property carId() As System.Nullable(Of Long)
+        Get
+            Return Me.carIdField
+        End Get
+        Set
+            Me.carIdField = value
+            Me.RaisePropertyChanged("carId")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property manuName() As String
+        Get
+            Return Me.manuNameField
+        End Get
+        Set
+            Me.manuNameField = value
+            Me.RaisePropertyChanged("manuName")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property modelName() As String
+        Get
+            Return Me.modelNameField
+        End Get
+        Set
+            Me.modelNameField = value
+            Me.RaisePropertyChanged("modelName")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property typeName() As String
+        Get
+            Return Me.typeNameField
+        End Get
+        Set
+            Me.typeNameField = value
+            Me.RaisePropertyChanged("typeName")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://carselection.datatype.tocinterface.cat.tecdoc.net")>  _
+Public Class VehicleByIdWithTermRecord
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private carIdField As System.Nullable(Of Long)
+    
+    Private termField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property carId() As System.Nullable(Of Long)
+        Get
+            Return Me.carIdField
+        End Get
+        Set
+            Me.carIdField = value
+            Me.RaisePropertyChanged("carId")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property term() As String
+        Get
+            Return Me.termField
+        End Get
+        Set
+            Me.termField = value
+            Me.RaisePropertyChanged("term")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://carselection.datatype.tocinterface.cat.tecdoc.net")>  _
 Public Class AxleByCarIdRecord
     Inherits Object
     Implements System.ComponentModel.INotifyPropertyChanged
@@ -921,6 +1039,37 @@ Public Class MotorCodesByCarIdRecordSeq
         Set
             Me.emptyField = value
             Me.RaisePropertyChanged("empty")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://carselection.datatype.tocinterface.cat.tecdoc.net")>  _
+Public Class MotorCodesByCarIdRecord
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private motorCodeField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property motorCode() As String
+        Get
+            Return Me.motorCodeField
+        End Get
+        Set
+            Me.motorCodeField = value
+            Me.RaisePropertyChanged("motorCode")
         End Set
     End Property
     

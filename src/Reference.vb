@@ -73,6 +73,74 @@ End Class
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://articles.datatype.tocinterface.cat.tecdoc.net")>  _
+Public Class ArticleLinkedVehiclesByIdRecord
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private carIdField As System.Nullable(Of Long)
+    
+    Private manuDescField As String
+    
+    Private modelDescField As String
+    
+    Private carDescField As String
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property carId() As System.Nullable(Of Long)
+        Get
+            Return Me.carIdField
+        End Get
+        Set
+            Me.carIdField = value
+            Me.RaisePropertyChanged("carId")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property manuDesc() As String
+        Get
+            Return Me.manuDescField
+        End Get
+        Set
+            Me.manuDescField = value
+            Me.RaisePropertyChanged("manuDesc")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property modelDesc() As String
+        Get
+            Return Me.modelDescField
+        End Get
+        Set
+            Me.modelDescField = value
+            Me.RaisePropertyChanged("modelDesc")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property carDesc() As String
+        Get
+            Return Me.carDescField
+        End Get
+        Set
+            Me.carDescField = value
+            Me.RaisePropertyChanged("carDesc")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://articles.datatype.tocinterface.cat.tecdoc.net")>  _
 Public Class ArticleLinkedMotorsByIdRecord
     Inherits Object
     Implements System.ComponentModel.INotifyPropertyChanged
@@ -825,6 +893,48 @@ Public Class MarkByIdRecordSeq
         Set
             Me.emptyField = value
             Me.RaisePropertyChanged("empty")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="http://carselection.datatype.tocinterface.cat.tecdoc.net")>  _
+Public Class MarkByIdRecord
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private markIdField As System.Nullable(Of Long)
+    
+    Private markNameField As String
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property markId() As System.Nullable(Of Long)
+        Get
+            Return Me.markIdField
+        End Get
+        Set
+            Me.markIdField = value
+            Me.RaisePropertyChanged("markId")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.SoapElementAttribute(IsNullable:=true)>  _
+    Public Property markName() As String
+        Get
+            Return Me.markNameField
+        End Get
+        Set
+            Me.markNameField = value
+            Me.RaisePropertyChanged("markName")
         End Set
     End Property
     

@@ -31,7 +31,9 @@ Public Class TecdocToCatClient
     ''' configuration, otherwise construction fails.
     ''' </summary>
     Public Sub New(ByVal endpointConfigurationName As String)
-        MyBase.New(endpointConfigurationName)
+        ' .NET's ClientBase takes no configuration name: its configuration constructor throws
+        ' PlatformNotSupportedException, as do the two overloads below that call it.
+        MyBase.New
     End Sub
     
     ''' <summary>
@@ -40,7 +42,7 @@ Public Class TecdocToCatClient
     ''' construction.
     ''' </summary>
     Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-        MyBase.New(endpointConfigurationName, remoteAddress)
+        MyBase.New
     End Sub
     
     ''' <summary>
@@ -48,7 +50,7 @@ Public Class TecdocToCatClient
     ''' along with the URI.
     ''' </summary>
     Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-        MyBase.New(endpointConfigurationName, remoteAddress)
+        MyBase.New
     End Sub
     
     ''' <summary>
