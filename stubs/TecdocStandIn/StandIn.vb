@@ -49,13 +49,13 @@ Public Class StandIn
 
     Private Sub Answer(ByVal context As HttpListenerContext)
         Dim text = New IO.StreamReader(context.Request.InputStream).ReadToEnd()
-        Dim reader = XmlReader.Create(New IO.StringReader(text))
-        reader.ReadToFollowing("Body", SoapEnv)
-        reader.ReadStartElement()
-        reader.MoveToContent()
-        Dim method = GetType(TecdocToCat).GetMethod(reader.LocalName)
         Dim body As Action(Of XmlWriter)
         Try
+            Dim reader = XmlReader.Create(New IO.StringReader(text))
+            reader.ReadToFollowing("Body", SoapEnv)
+            reader.ReadStartElement()
+            reader.MoveToContent()
+            Dim method = GetType(TecdocToCat).GetMethod(reader.LocalName)
             If method Is Nothing Then Throw New ArgumentException("unknown operation " & reader.LocalName)
             Dim result = Reply(method, If(method.GetParameters().Length = 0, Nothing,
                 CType(Serializer(method, False).Deserialize(reader, SoapEnc), Object())(0)))
