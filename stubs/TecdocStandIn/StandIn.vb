@@ -26,7 +26,9 @@ Public Class StandIn
 
     Public Sub Start()
         listener.Start()
-        Dim serving As New System.Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+        ' The catalogue's numbers are written as the wire writes them (12.5), so they are read in
+        ' the invariant culture, whatever culture the machine is set to.
+        Dim serving As New System.Threading.Thread(AddressOf Serve) With {.IsBackground = True, .CurrentCulture = Globalization.CultureInfo.InvariantCulture}
         serving.Start()
     End Sub
 
