@@ -26,8 +26,8 @@ Public Class StandIn
 
     Public Sub Start()
         listener.Start()
-        ' The catalogue's numbers are written as the wire writes them (12.5), so they are read in
-        ' the invariant culture, whatever culture the machine is set to.
+        ' Numbers held as text (attrValue "12.5") are read in the invariant culture, whatever
+        ' culture the machine is set to.
         Dim serving As New System.Threading.Thread(AddressOf Serve) With {.IsBackground = True, .CurrentCulture = Globalization.CultureInfo.InvariantCulture}
         serving.Start()
     End Sub

@@ -270,8 +270,8 @@ Public Class JobTests
         Assert.ThrowsAny(Of CommunicationException)(Function() nowhere.getLoad())
     End Sub
 
-    ' Every record, sequence and message type raises PropertyChanged under the name of the
-    ' property that was set.
+    ' Every record and sequence in the generated form raises PropertyChanged under the name of
+    ' the property that was set.
     <Fact>
     Public Sub Job20_SettersRaisePropertyChangedWithThePropertyName()
         Dim notifying = GetType(TecdocToCatClient).Assembly.GetTypes().Where(Function(type) GetType(System.ComponentModel.INotifyPropertyChanged).IsAssignableFrom(type)).ToList()
