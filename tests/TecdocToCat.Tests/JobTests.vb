@@ -215,15 +215,13 @@ Public Class JobTests
         ' A stand-in on a machine whose culture writes 12,5 reads the catalogue's 12.5 the same way.
         Dim machineCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("de-DE")
-        Dim germanUrl = "http://127.0.0.1:" & StandInFixture.FreePort() & "/"
-        Dim german As New TecdocStandIn.StandIn(germanUrl, "de")
+        Dim german As New StandInFixture()
         Try
-            german.Start()
-            Dim germanClient As New TecdocToCatClient(New BasicHttpBinding(), New EndpointAddress(germanUrl))
+            Dim germanClient = german.NewClient()
             Assert.Equal("9101", Column(germanClient.getCriteriaFilterArticlesByValuesNumeric(New CriteriaFilterArticlesByValuesNumericRequest With {.articleIds = {9101, 9102}, .attrId = 100, .attrValue = 12.5}), "articleId"))
             Assert.Equal("9101", Column(germanClient.getCriteriaFilterArticlesByValuesInterval(New CriteriaFilterArticlesByValuesIntervalRequest With {.articleIds = {9101, 9102}, .attrId = 100, .attrValueFrom = 12.4, .attrValueTo = 12.6}), "articleId"))
         Finally
-            german.Stop()
+            german.Dispose()
             Globalization.CultureInfo.DefaultThreadCurrentCulture = machineCulture
         End Try
     End Sub
