@@ -2,8 +2,8 @@ Imports System.ServiceModel
 Imports ValteTec.Service.TecdocService
 Imports Xunit
 
-' One test for each job in jobs.md, each through TecdocToCatClient against the stand-in.
-Public Class JobTests
+' Each test calls the stand-in through TecdocToCatClient.
+Public Class TecdocToCatClientTests
     Implements IClassFixture(Of StandInFixture)
 
     Private ReadOnly fixture As StandInFixture
@@ -20,7 +20,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub Job01_ConnectsOnABindingAndAddress_ConfigurationConstructorsAreNotSupported()
+    Public Sub ConnectsOnABindingAndAddress_ConfigurationConstructorsAreNotSupported()
         Assert.Equal("tests", client.getTarget())
         Assert.Throws(Of PlatformNotSupportedException)(Function() New TecdocToCatClient())
         Assert.Throws(Of PlatformNotSupportedException)(Function() New TecdocToCatClient("endpoint"))
@@ -29,7 +29,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_ServiceStatus()
+    Public Sub ServiceStatus()
         Dim load = client.getLoad()
         Assert.Equal(load + 1, client.getLoad())
         Assert.Equal("tests", client.getTarget())
@@ -38,13 +38,13 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_RegisteredAddressesComeBackAsTheWholeList()
+    Public Sub RegisteredAddressesComeBackAsTheWholeList()
         Assert.Equal("http://127.0.0.1:1/a", Column(client.addDynamicAddress(New DynamicAddressRequest With {.address = "http://127.0.0.1:1/a"}), "address"))
         Assert.Equal("http://127.0.0.1:1/a,http://127.0.0.1:1/b", Column(client.addDynamicAddress(New DynamicAddressRequest With {.address = "http://127.0.0.1:1/b"}), "address"))
     End Sub
 
     <Fact>
-    Public Sub Job04_ReferenceLists()
+    Public Sub ReferenceLists()
         Assert.Equal("German,English", Column(client.getLanguages(New LanguagesRequest With {.lang = "en"}), "languageName"))
         Assert.Equal("DE,AT", Column(client.getCountries(New CountriesRequest With {.lang = "en"}), "countryCode"))
         Assert.Equal("Europa", Column(client.getCountryGroups(New CountryGroupsRequest With {.lang = "de"}), "countryGroupName"))
@@ -56,7 +56,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_VehicleSelectionLists()
+    Public Sub VehicleSelectionLists()
         Assert.Equal("5,6", Column(client.getVehicleManufacturers2(New VehicleManufacturers2Request With {.carType = 1}), "manuId"))
         Assert.Equal("7", Column(client.getVehicleManufacturers3(New VehicleManufacturers3Request With {.carType = 2}), "manuId"))
         Assert.Equal("50", Column(client.getVehicleModels2(New VehicleModels2Request With {.carType = 1, .manuId = 5}), "modelId"))
@@ -67,7 +67,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_VehicleSearch()
+    Public Sub VehicleSearch()
         Assert.Equal("1001,1002", Column(client.getVehicleIdsByCarTypeManuIdTerm(New VehicleIdsByCarTypeManuIdTermRequest With {.carType = 1, .manuId = 5, .term = "sprint"}), "carId"))
         Assert.Equal("1003", Column(client.getVehicleIdsByCarTypeManuIdTerm2(New VehicleIdsByCarTypeManuIdTerm2Request With {.carType = 1, .manuId = 6, .term = "CITY"}), "carId"))
         Assert.Equal("1002", Column(client.getVehicleIdsByCarTypeManuIdModelIdCriteria2(New VehicleIdsByCarTypeManuIdModelIdCriteria2Request With {.carType = 1, .manuId = 5, .modelId = 50, .fuelTypeId = 22, .constructionTypeId = 12}), "carId"))
@@ -85,7 +85,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_VehicleDetailsWithNestedParts()
+    Public Sub VehicleDetailsWithNestedParts()
         Assert.Equal("1.4,1.0", Column(client.getVehicleByIds(New VehicleByIdsRequest With {.carIds = {1001, 1003}}), "typeName"))
         Assert.Equal("2.0 D", Column(client.getVehicleByIdsStringList(New VehicleByIdsStringListRequest With {.carIds = {"1002"}}), "typeName"))
         Assert.Equal("1003", Column(client.getVehicleByIds2StringList(New VehicleByIds2StringListRequest With {.carIds = {"1003"}}), "carId"))
@@ -102,7 +102,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_Axles()
+    Public Sub Axles()
         Assert.Equal("80,81", Column(client.getAxlesManufacturers2(New AxlesManufacturers2Request()), "manuId"))
         Assert.Equal("810", Column(client.getAxleModels(New AxleModelsRequest With {.manuId = 81}), "modelId"))
         Assert.Equal("420x180", Column(client.getAxleBrakeSizes(New AxleBrakeSizesRequest With {.lang = "en"}), "brakeSizeName"))
@@ -120,7 +120,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_Motors()
+    Public Sub Motors()
         Assert.Equal("5,6", Column(client.getMotorManufacturers2(New MotorManufacturers2Request()), "manuId"))
         Assert.Equal("300", Column(client.getMotorIdsByManuIdCriteria(New MotorIdsByManuIdCriteriaRequest With {.manuId = 5, .motorCode = "AL14"}), "motorId"))
         Assert.Equal("302", Column(client.getMotorIdsByManuIdCriteria2(New MotorIdsByManuIdCriteria2Request With {.manuId = 6, .motorCode = "BC10"}), "motorId"))
@@ -135,14 +135,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_VendorsAndMarks()
+    Public Sub VendorsAndMarks()
         Assert.Equal("500,501", Column(client.getVendorIds(New VendorIdsRequest()), "vendorId"))
         Assert.Equal("North Vendor,South Vendor", Column(client.getVendorIds2(New VendorIds2Request()), "vendorName"))
         Assert.Equal("City", Column(client.getMarkById(New MarkByIdRequest With {.markId = 401}), "markName"))
     End Sub
 
     <Fact>
-    Public Sub Job11_AssemblyGroups()
+    Public Sub AssemblyGroups()
         Assert.Equal("Brakes,Filters,Brakes", Column(client.getShortCuts2(New ShortCuts2Request()), "shortCutName"))
         Assert.Equal("1", Column(client.getLinkedShortCuts(New LinkedShortCutsRequest With {.linkingTargetId = 1003}), "shortCutId"))
         Assert.Equal("101,102,101", Column(client.getChildNodesAllLinkingTarget2(New ChildNodesAllLinkingTarget2Request With {.parentNodeId = 100}), "assemblyGroupNodeId"))
@@ -153,7 +153,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job12_GenericArticles()
+    Public Sub GenericArticles()
         Assert.Equal("3003", Column(client.getGenericArticlesByManufacturer4(New GenericArticlesByManufacturer4Request With {.brandNos = {20}}), "genericArticleId"))
         Assert.Equal("3001,3002", Column(client.getGenericArticlesByManufacturer4StringList(New GenericArticlesByManufacturer4StringListRequest With {.brandNos = {"10"}}), "genericArticleId"))
         Assert.Equal("3003", Column(client.getGenericArticlesByManufacturer4Single(New GenericArticlesByManufacturer4SingleRequest With {.brandNo = 20}), "genericArticleId"))
@@ -165,7 +165,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_ArticleSearch()
+    Public Sub ArticleSearch()
         Assert.Equal("9101,9102", Column(client.getArticleIds2(New ArticleIds2Request With {.brandNo = 10, .genericArticleIds = {3001, 3002}}), "articleId"))
         Assert.Equal("9102", Column(client.getArticleIds2StringList(New ArticleIds2StringListRequest With {.brandNo = 10, .genericArticleIds = {"3002"}}), "articleId"))
         Assert.Equal("9103", Column(client.getArticleIds2Single(New ArticleIds2SingleRequest With {.brandNo = 20, .genericArticleId = 3003}), "articleId"))
@@ -178,7 +178,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job14_ArticleDetailsWithNestedParts()
+    Public Sub ArticleDetailsWithNestedParts()
         Dim article = client.getArticlesByIds2(New ArticlesByIdsRequest With {.articleIds = {9101}}).data.array.Single()
         Assert.Equal("AP-100", article.directArticle.articleNo)
         Assert.Equal(55001L, article.assignedArticle.articleLinkId)
@@ -198,7 +198,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job15_ArticleCriteria()
+    Public Sub ArticleCriteria()
         Assert.Equal("Width", Column(client.getRequiredAttributes(New RequiredAttributesRequest With {.genericArticleId = 3002}), "attrName"))
         Assert.Equal("100,200", Column(client.getCriteriaAttributesByCriteriaArticles(New CriteriaAttributesByCriteriaArticlesRequest With {.articleIds = {9101}}), "attrId"))
         Assert.Equal("100", Column(client.getCriteriaAttributesByCriteriaArticlesStringList(New CriteriaAttributesByCriteriaArticlesStringListRequest With {.articleIds = {"9102"}}), "attrId"))
@@ -227,7 +227,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job16_ArticleDocuments()
+    Public Sub ArticleDocuments()
         Dim document = client.getArticleDocuments(New ArticleDocumentsRequest With {.articleId = 9101}).data.array.Single()
         Assert.Equal({CByte(137), CByte(80), CByte(78), CByte(71)}, document.docData)
         Assert.Equal("disc.pdf", Column(client.getArticleDocumentsByDocId(New ArticleDocumentsByDocIdRequest With {.docId = 6002}), "docName"))
@@ -239,14 +239,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job17_AccessoriesAndParts()
+    Public Sub AccessoriesAndParts()
         Assert.Equal("BB-300", Column(client.getArticleHasAccessoryList(New ArticleHasAccessoryListRequest With {.articleId = 9101}), "accessoryArticleNo"))
         Assert.True(client.getArticleAccessoryList4(New ArticleAccessoryListRequest With {.articleId = 9102}).data.empty)
         Assert.Equal("2", Column(client.getArticlePartList2(New ArticlePartList2Request With {.articleId = 9101}), "quantity"))
     End Sub
 
     <Fact>
-    Public Sub Job18_ArticleLinkage()
+    Public Sub ArticleLinkage()
         Assert.Equal("1001,1002", Column(client.getArticleLinkedAllLinkingTarget2(New ArticleLinkedAllLinkingTarget2Request With {.articleId = 9101}), "linkingTargetId"))
         Assert.Equal("Boreal Cars", Column(client.getArticleLinkedAllLinkingTargetManufacturer(New ArticleLinkedAllLinkingTargetManufacturerRequest With {.articleId = 9102}), "manuName"))
         Assert.Equal("1003", Column(client.getArticleLinkedAllLinkingTargetsByIds2Single(New ArticleLinkedAllLinkingTargetsByIds2SingleRequest With {.articleLinkId = 55003}), "linkingTargetId"))
@@ -260,7 +260,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job19_ErrorsComeBackAsRaised()
+    Public Sub ErrorsComeBackAsRaised()
         Assert.Contains("carIds", Assert.Throws(Of FaultException)(Function() client.getVehicleByIds(New VehicleByIdsRequest With {.carIds = {}})).Message)
         Assert.Contains("markId", Assert.Throws(Of FaultException)(Function() client.getMarkById(New MarkByIdRequest())).Message)
         Assert.Contains("lang", Assert.Throws(Of FaultException)(Function() client.getLanguages(New LanguagesRequest With {.lang = ""})).Message)
@@ -271,7 +271,7 @@ Public Class JobTests
     ' Every record and sequence in the generated form raises PropertyChanged under the name of
     ' the property that was set.
     <Fact>
-    Public Sub Job20_SettersRaisePropertyChangedWithThePropertyName()
+    Public Sub SettersRaisePropertyChangedWithThePropertyName()
         Dim notifying = GetType(TecdocToCatClient).Assembly.GetTypes().Where(Function(type) GetType(System.ComponentModel.INotifyPropertyChanged).IsAssignableFrom(type)).ToList()
         Assert.Contains(GetType(MarkByIdRecord), notifying)
         For Each type In notifying
