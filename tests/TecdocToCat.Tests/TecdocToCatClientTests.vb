@@ -229,7 +229,7 @@ Public Class TecdocToCatClientTests
     <Fact>
     Public Sub ArticleDocuments()
         Dim document = client.getArticleDocuments(New ArticleDocumentsRequest With {.articleId = 9101}).data.array.Single()
-        Assert.Equal({CByte(137), CByte(80), CByte(78), CByte(71)}, document.docData)
+        Assert.Equal(New Byte() {137, 80, 78, 71}, document.docData)
         Assert.Equal("disc.pdf", Column(client.getArticleDocumentsByDocId(New ArticleDocumentsByDocIdRequest With {.docId = 6002}), "docName"))
         Assert.Equal("6002", Column(client.getThumbnailByArticleId(New ThumbnailByArticleIdRequest With {.articleId = 9102}), "docId"))
         Assert.Equal("6001", Column(client.getCsgDocumentDataByArticleId2(New CsgDocumentDataByArticleIdRequest With {.articleId = 9101}), "docId"))
